@@ -12,10 +12,10 @@ Public Class Form1
         If CALCTYPE.Text = "Condenser" And Convert.ToDouble(TGOUT.Text) < Convert.ToDouble(TGIN.Text) Then
             TGIN.Text = "0"
             TGOUT.Text = "20"
-            If LIQUIDTYPE.SelectedItem = "Water" Then
-                MsgBox("Water is not a valid freon")
-                Exit Sub
-            End If
+        End If
+        If CALCTYPE.Text = "Condenser" And LIQUIDTYPE.SelectedItem = "Water" Then
+            MsgBox("Water is not a valid freon")
+            Exit Sub
         End If
 
         ' Direct expansion cools the air, so an outlet above the inlet is replaced with the load

@@ -161,6 +161,12 @@ Public Class Form1Tests
         Assert.Equal("Water is not a valid freon", Compute())
         Assert.Equal("0 20", Field("TGIN").Text & " " & Field("TGOUT").Text)
         Assert.Equal(".", Field("KWOUT").Text)
+
+        ' Water is refused with a proper outlet too
+        Field("TGIN").Text = "20"
+        Field("TGOUT").Text = "30"
+        Assert.Equal("Water is not a valid freon", Compute())
+        Assert.Equal("20 30", Field("TGIN").Text & " " & Field("TGOUT").Text)
     End Sub
 
     <Fact>
