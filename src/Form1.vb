@@ -70,7 +70,7 @@ Public Class Form1
         If CALCTYPE.SelectedItem = "Direct Expansion" Then aInputValues(37) = 2
         If CALCTYPE.SelectedItem = "Condenser" Then aInputValues(37) = 3
 
-        ' Liquid      / LInput(37) = 1
+        ' Liquid      / aInputValues(37) = 1
         If aInputValues(37) = 1 Then
 
             aInputValues(16) = 1 'WATER is the only liquid
@@ -96,7 +96,7 @@ Public Class Form1
 
         End If
         '-----------------------------------------------------
-        'Direct Expansion / LInput(37) = 2
+        'Direct Expansion / aInputValues(37) = 2
         If aInputValues(37) = 2 Then
             'Transform text to type
             If ((LIQUIDTYPE.SelectedItem = "Steam") Or (LIQUIDTYPE.SelectedItem = "Water")) Then
